@@ -99,10 +99,9 @@ Public Class FormsTests
                                     offered = window.SaveFileDialog1.FileName
                                     offeredIn = window.SaveFileDialog1.InitialDirectory
                                     times.Add(main.timerightnow())
-                                    f.Controls.OfType(Of ComboBox).First(Function(c) c.Text = offered).Text = target
                                     ' The file exists, so the dialog asks before it lets the program replace it.
                                     WhenOpen(Function(prompt) prompt.GetType().Name = "MessageBoxForm", Sub(prompt) Press(prompt, "OK"))
-                                    Press(f, "Save")
+                                    ChooseFile(f, offered, target)
                                 End Sub)
                        window.btSave.PerformClick()
 
@@ -141,8 +140,7 @@ Public Class FormsTests
                                                  message = box.GetType().GetProperty("UIAMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
                                                  Press(box, "OK")
                                              End Sub)
-                                    f.Controls.OfType(Of ComboBox).First(Function(c) c.Text = window.SaveFileDialog1.FileName).Text = target
-                                    Press(f, "Save")
+                                    ChooseFile(f, window.SaveFileDialog1.FileName, target)
                                 End Sub)
                        window.btSave.PerformClick()
 

@@ -72,6 +72,12 @@ Friend Module Ui
         form.Controls.OfType(Of Button).First(Function(b) b.Text = text).PerformClick()
     End Sub
 
+    ''' <summary>Types a path over the name that Mono's save dialog offers, then presses its Save.</summary>
+    Sub ChooseFile(ByVal dialog As Form, ByVal offered As String, ByVal path As String)
+        dialog.Controls.OfType(Of ComboBox).First(Function(c) c.Text = offered).Text = path
+        Press(dialog, "Save")
+    End Sub
+
     ''' <summary>Shows the main window as the program does, answering the reminder with OK.</summary>
     Function StartMainWindow() As RA.Form1
         WhenOpen(Function(f) TypeOf f Is RA.dlgNotPlus, Sub(f) CType(f, RA.dlgNotPlus).OK_Button.PerformClick())
