@@ -3,9 +3,7 @@ Public Class externalcommand
     Private Sub btSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSave.Click
         Dim r As String
         Dim defaultname As String
-        Dim FilePath As String
         Dim MyWriter As System.IO.StreamWriter
-        Dim sFileName As String
         Dim title As String
 
         ' The form's Text needs a space, and the word before it starts the file name ("ipconfig
