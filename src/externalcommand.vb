@@ -1,7 +1,7 @@
 Public Class externalcommand
 
     Private Sub btSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSave.Click
-        Dim r As String
+        Dim r As DialogResult
         Dim defaultname As String
         Dim MyWriter As System.IO.StreamWriter
         Dim title As String
@@ -14,8 +14,7 @@ Public Class externalcommand
         Me.SaveFileDialog1.FileName = defaultname
 
         r = SaveFileDialog1.ShowDialog 'show the dialog
-        ' DialogResult.OK is 1, so only OK writes the file.
-        If r = 1 Then ' check if user press ok
+        If r = DialogResult.OK Then ' check if user press ok
             Try
                 defaultname = SaveFileDialog1.FileName ' get the file name from user
                 ' This writer replaces any file of that name.
