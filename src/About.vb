@@ -4,7 +4,7 @@ Public Class About
     Private Sub About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        LinkLabel2.Text = "Click here to upgrade to Remote Assistance Helper Plus." & Chr(13) & Chr(10) & "Remove 25 machine limit." & Chr(13) & Chr(10) & "No more NAG screen at startup."
+        LinkLabel2.Text = "Click here to upgrade to Remote Assistance Helper Plus." & vbCrLf & "Remove 25 machine limit." & vbCrLf & "No more NAG screen at startup."
         ' The edition is decided only by the main form's title. Renaming Form1's text changes
         ' which branch below runs.
         lbRemoteAssistantHelperTitle.Text = Form1.Text
@@ -47,11 +47,11 @@ Public Class About
         ' If no title matches, the designer defaults stay: Panel1 hidden, Panel2 and btUpgrade
         ' shown, full window height.
         lbDisclaimer.Text = "Disclaimer: This product is not warrantied.  Use at your own risk.  I take no responsibility if it adversely affects your machine.  There is no SPYWARE in this product.  This product may not be modified or redistributed without prior consent."
-        lbBeerWare.Text = "This product is limited to displaying the first 25 machines in you domain/workgroup.  If you support more machines or are using it commercially, please upgrade to the Plus version.  If you don't need the Plus version but want to support further development of the project, please donate to the" & Chr(13) & Chr(10) & "project.  Any amount is appreciated.  CHEERS!"
+        lbBeerWare.Text = "This product is limited to displaying the first 25 machines in you domain/workgroup.  If you support more machines or are using it commercially, please upgrade to the Plus version.  If you don't need the Plus version but want to support further development of the project, please donate to the" & vbCrLf & "project.  Any amount is appreciated.  CHEERS!"
         ' Reads the title set above, so the description names whichever edition is running.
-        lbAbout.Text = "Windows XP includes 2 very useful remote assistance tools, Remote Assistance and Remote Desktop.  In a large environment, however, it can be very tedious to manually type the name each time you want to control another PC." & Chr(13) & Chr(10) + Chr(13) & Chr(10) & lbRemoteAssistantHelperTitle.Text & " eliminates the need to remember each machine name by providing a real-time list of what machines are active on your domain or workgroup.  Simply highlight the machine you want to control and choose either Remote Desktop or Remote Assistant." & Chr(13) & Chr(10) + Chr(13) & Chr(10)
+        lbAbout.Text = "Windows XP includes 2 very useful remote assistance tools, Remote Assistance and Remote Desktop.  In a large environment, however, it can be very tedious to manually type the name each time you want to control another PC." & vbCrLf & vbCrLf & lbRemoteAssistantHelperTitle.Text & " eliminates the need to remember each machine name by providing a real-time list of what machines are active on your domain or workgroup.  Simply highlight the machine you want to control and choose either Remote Desktop or Remote Assistant." & vbCrLf & vbCrLf
 
-        lbAbout.Text = lbAbout.Text & "System Requirements: Windows XP Pro and Dotnet 2.0 Framework " + Chr(13) & Chr(10) + Chr(13) & Chr(10) & "Note: To use Remote Assistance, the remote machine must be configured to accept Unsolicited Remote Assistance offers.  See the following Microsoft article for help."
+        lbAbout.Text = lbAbout.Text & "System Requirements: Windows XP Pro and Dotnet 2.0 Framework " & vbCrLf & vbCrLf & "Note: To use Remote Assistance, the remote machine must be configured to accept Unsolicited Remote Assistance offers.  See the following Microsoft article for help."
     End Sub
 
     Private Sub btCloseAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCloseAbout.Click
